@@ -1,0 +1,17 @@
+Imports System
+Imports Snowbot.ExtensionMethods
+
+''' <summary>
+''' The attribute lets MoonSharp scripts use this type's public members once it is registered.
+''' </summary>
+<MoonSharp.Interpreter.MoonSharpUserData()> _
+Public Class AbstractGameActionMessage
+    Inherits NetworkMessage
+
+    Public Property ProtocolID() As Integer
+
+    Private _isInitialized As Boolean
+
+    Public actionId As System.UInt32 = Nothing
+    Public sourceId As Double = Nothing
+End Class
