@@ -5,11 +5,21 @@ Imports Snowbot.ExtensionMethods
 Public Class AbstractGameActionFightTargetedAbilityMessage
     Inherits AbstractGameActionMessage
 
+    Public Sub New()
+        MyBase.New()
+    End Sub
+    Public Sub New(ByVal arg_actionId As Integer, ByVal arg_sourceId As Double, ByVal arg_targetId As Double, ByVal arg_destinationCellId As Integer, ByVal arg_critical As SByte, ByVal arg_silentCast As Boolean)
+        MyBase.New(arg_actionId, arg_sourceId)
+        targetId = arg_targetId
+        destinationCellId = arg_destinationCellId
+        critical = arg_critical
+        silentCast = arg_silentCast
+    End Sub
+
     ''' <summary>
-    ''' Overloads with the base signature hides the base ProtocolID, so a base-typed reference reads
-    ''' a separate value.
+    ''' Overrides the base ProtocolID, so a base-typed reference reads this same value.
     ''' </summary>
-    Public Overloads Property ProtocolID() As Integer
+    Public Overrides ReadOnly Property ProtocolID() As Integer
 
     Private _isInitialized As Boolean
 

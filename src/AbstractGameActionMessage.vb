@@ -8,7 +8,16 @@ Imports Snowbot.ExtensionMethods
 Public Class AbstractGameActionMessage
     Inherits NetworkMessage
 
-    Public Property ProtocolID() As Integer
+    Public Sub New()
+        MyBase.New()
+    End Sub
+    Public Sub New(ByVal arg_actionId As Integer, ByVal arg_sourceId As Double)
+        MyBase.New()
+        actionId = arg_actionId
+        sourceId = arg_sourceId
+    End Sub
+
+    Public Overrides ReadOnly Property ProtocolID() As Integer
 
     Private _isInitialized As Boolean
 

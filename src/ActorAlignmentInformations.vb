@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class ActorAlignmentInformations
+    Inherits NetworkType
+End Class

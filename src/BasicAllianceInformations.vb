@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class BasicAllianceInformations
+    Inherits NetworkType
+End Class

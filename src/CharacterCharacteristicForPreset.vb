@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class CharacterCharacteristicForPreset
+    Inherits NetworkType
+End Class

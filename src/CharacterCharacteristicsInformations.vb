@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class CharacterCharacteristicsInformations
+    Inherits NetworkType
+End Class

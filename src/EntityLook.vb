@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class EntityLook
+    Inherits NetworkType
+End Class

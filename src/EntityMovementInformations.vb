@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class EntityMovementInformations
+    Inherits NetworkType
+End Class

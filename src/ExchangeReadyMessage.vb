@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class ExchangeReadyMessage
+    Inherits NetworkMessage
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class FightResultListEntry
+    Inherits NetworkType
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class FightTeamMemberCharacterInformations
+    Inherits FightTeamMemberInformations
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class GuildInformations
+    Inherits NetworkType
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class IdentifiedEntityDispositionInformations
+    Inherits NetworkType
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class NamedPartyTeamWithOutcome
+    Inherits NetworkType
+End Class

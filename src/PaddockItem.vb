@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class PaddockItem
+    Inherits NetworkType
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class PlayerStatus
+    Inherits NetworkType
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class Preset
+    Inherits NetworkType
+End Class

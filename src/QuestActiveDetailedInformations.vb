@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class QuestActiveDetailedInformations
+    Inherits NetworkType
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class SpellForPreset
+    Inherits NetworkType
+End Class

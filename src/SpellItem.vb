@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class SpellItem
+    Inherits NetworkType
+End Class

@@ -1,0 +1,4 @@
+<MoonSharp.Interpreter.MoonSharpUserData>
+Public Class SpellsPreset
+    Inherits Preset
+End Class
