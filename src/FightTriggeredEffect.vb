@@ -10,7 +10,7 @@ Public Class FightTriggeredEffect
     ''' <summary>
     ''' All four fields are plain signed Integers, and scripts read them by these exact names.
     ''' </summary>
-    Public Reader As Integer
+    Public param1 As Integer
     Public param2 As Integer
     Public param3 As Integer
     Public delay As Integer

@@ -15,6 +15,12 @@ Public Class MessageTests
     End Sub
 
     <Fact>
+    Public Sub LuaReadsATriggeredEffectsParametersByTheirProtocolNames()
+        Dim effect As New FightTriggeredEffect() With {.param2 = 2, .param3 = 3}
+        Assert.Equal("0 2 3", Run("e", effect, "return e.param1, e.param2, e.param3"))
+    End Sub
+
+    <Fact>
     Public Sub TriggerEffectAndCautiousMovementsFillTheirBaseFields()
         Dim trigger As New GameActionFightTriggerEffectMessage(5, 2.5, 7, 42)
         Assert.Equal({5UI, 42UI}, {trigger.actionId, trigger.boostUID})
