@@ -114,13 +114,11 @@ Partial Public Class BinaryOperations
                 Dim leftSigned As Long = left.ToInt642
                 Dim rightSigned As Long = right.ToInt642
                 Return New Int64Value(If(checkOverflow, leftSigned * rightSigned, leftSigned * rightSigned))
-            ' The product is computed in Single and only then widened to Double. The result
-            ' therefore carries Single precision, even though it is returned as a DoubleValue.
             Case TypeCode.Single
                 If isUnsigned Then
-                    Return New DoubleValue(CDbl(If(checkOverflow, left.Self.ToSingle * right.Self.ToSingle, left.Self.ToSingle * right.Self.ToSingle)))
+                    Return New SingleValue(If(checkOverflow, left.Self.ToSingle * right.Self.ToSingle, left.Self.ToSingle * right.Self.ToSingle))
                 End If
-                Return New DoubleValue(CDbl(If(checkOverflow, left.ToSingle * right.ToSingle, left.ToSingle * right.ToSingle)))
+                Return New SingleValue(If(checkOverflow, left.ToSingle * right.ToSingle, left.ToSingle * right.ToSingle))
             Case TypeCode.Double
                 If isUnsigned Then
                     Dim leftValue As Double = left.Self.ToDouble
