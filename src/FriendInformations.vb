@@ -12,7 +12,7 @@ Public Class FriendInformations
     ''' <summary>
     ''' Scripts reach this field by its exact spelling, so renaming it breaks them.
     ''' </summary>
-    Public achievementPointegers As Integer
+    Public achievementPoints As Integer
     Public leagueId As Integer
     Public ladderPosition As Integer
 End Class

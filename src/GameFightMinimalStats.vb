@@ -17,20 +17,20 @@ Public Class GameFightMinimalStats
     ''' without a compile error, so keep the argument list, the assignments below and the field list
     ''' in the same order.
     ''' </summary>
-    Public Sub New(ByVal arg_lifePointegers As UInteger, ByVal arg_maxLifePointegers As UInteger, ByVal arg_baseMaxLifePointegers As UInteger, ByVal arg_permanentDamagePercent As UInteger, ByVal arg_shieldPointegers As UInteger, ByVal arg_actionPointegers As Integer, ByVal arg_maxActionPointegers As Integer, ByVal arg_movementPointegers As Integer, ByVal arg_maxMovementPointegers As Integer, ByVal arg_summoner As Double, ByVal arg_summoned As Boolean, ByVal arg_neutralElementResistPercent As Integer, ByVal arg_earthElementResistPercent As Integer, ByVal arg_waterElementResistPercent As Integer, ByVal arg_airElementResistPercent As Integer, ByVal arg_fireElementResistPercent As Integer, ByVal arg_neutralElementReduction As Integer, ByVal arg_earthElementReduction As Integer, ByVal arg_waterElementReduction As Integer, ByVal arg_airElementReduction As Integer, ByVal arg_fireElementReduction As Integer, ByVal arg_criticalDamageFixedResist As Integer, ByVal arg_addDamageFixedResist As Integer, ByVal arg_pvpNeutralElementResistPercent As Integer, ByVal arg_pvpEarthElementResistPercent As Integer, ByVal arg_pvpWaterElementResistPercent As Integer, ByVal arg_pvpAirElementResistPercent As Integer, ByVal arg_pvpFireElementResistPercent As Integer, ByVal arg_pvpNeutralElementReduction As Integer, ByVal arg_pvpEarthElementReduction As Integer, ByVal arg_pvpWaterElementReduction As Integer, ByVal arg_pvpAirElementReduction As Integer, ByVal arg_pvpFireElementReduction As Integer, ByVal arg_dodgePALostProbability As UInteger, ByVal arg_dodgePMLostProbability As UInteger, ByVal arg_tackleBlock As Integer, ByVal arg_tackleEvade As Integer, ByVal arg_fixedDamageReflection As Integer, ByVal arg_invisibilityState As UInteger, ByVal arg_meleeDamageReceivedPercent As UInteger, ByVal arg_rangedDamageReceivedPercent As UInteger, ByVal arg_weaponDamageReceivedPercent As UInteger, ByVal arg_spellDamageReceivedPercent As UInteger)
+    Public Sub New(ByVal arg_lifePoints As UInteger, ByVal arg_maxLifePoints As UInteger, ByVal arg_baseMaxLifePoints As UInteger, ByVal arg_permanentDamagePercent As UInteger, ByVal arg_shieldPoints As UInteger, ByVal arg_actionPoints As Integer, ByVal arg_maxActionPoints As Integer, ByVal arg_movementPoints As Integer, ByVal arg_maxMovementPoints As Integer, ByVal arg_summoner As Double, ByVal arg_summoned As Boolean, ByVal arg_neutralElementResistPercent As Integer, ByVal arg_earthElementResistPercent As Integer, ByVal arg_waterElementResistPercent As Integer, ByVal arg_airElementResistPercent As Integer, ByVal arg_fireElementResistPercent As Integer, ByVal arg_neutralElementReduction As Integer, ByVal arg_earthElementReduction As Integer, ByVal arg_waterElementReduction As Integer, ByVal arg_airElementReduction As Integer, ByVal arg_fireElementReduction As Integer, ByVal arg_criticalDamageFixedResist As Integer, ByVal arg_addDamageFixedResist As Integer, ByVal arg_pvpNeutralElementResistPercent As Integer, ByVal arg_pvpEarthElementResistPercent As Integer, ByVal arg_pvpWaterElementResistPercent As Integer, ByVal arg_pvpAirElementResistPercent As Integer, ByVal arg_pvpFireElementResistPercent As Integer, ByVal arg_pvpNeutralElementReduction As Integer, ByVal arg_pvpEarthElementReduction As Integer, ByVal arg_pvpWaterElementReduction As Integer, ByVal arg_pvpAirElementReduction As Integer, ByVal arg_pvpFireElementReduction As Integer, ByVal arg_dodgePALostProbability As UInteger, ByVal arg_dodgePMLostProbability As UInteger, ByVal arg_tackleBlock As Integer, ByVal arg_tackleEvade As Integer, ByVal arg_fixedDamageReflection As Integer, ByVal arg_invisibilityState As UInteger, ByVal arg_meleeDamageReceivedPercent As UInteger, ByVal arg_rangedDamageReceivedPercent As UInteger, ByVal arg_weaponDamageReceivedPercent As UInteger, ByVal arg_spellDamageReceivedPercent As UInteger)
         MyBase.New()
-        ' Current life is not checked against maxLifePointegers or baseMaxLifePointegers; a value
+        ' Current life is not checked against maxLifePoints or baseMaxLifePoints; a value
         ' above either is stored unchanged.
-        lifePointegers = arg_lifePointegers
-        maxLifePointegers = arg_maxLifePointegers
-        baseMaxLifePointegers = arg_baseMaxLifePointegers
+        lifePoints = arg_lifePoints
+        maxLifePoints = arg_maxLifePoints
+        baseMaxLifePoints = arg_baseMaxLifePoints
         permanentDamagePercent = arg_permanentDamagePercent
-        shieldPointegers = arg_shieldPointegers
+        shieldPoints = arg_shieldPoints
         ' Action and movement points are signed, so a negative current value is accepted.
-        actionPointegers = arg_actionPointegers
-        maxActionPointegers = arg_maxActionPointegers
-        movementPointegers = arg_movementPointegers
-        maxMovementPointegers = arg_maxMovementPointegers
+        actionPoints = arg_actionPoints
+        maxActionPoints = arg_maxActionPoints
+        movementPoints = arg_movementPoints
+        maxMovementPoints = arg_maxMovementPoints
         ' summoner and summoned are set independently; nothing here keeps them consistent.
         summoner = arg_summoner
         summoned = arg_summoned
@@ -84,15 +84,15 @@ Public Class GameFightMinimalStats
     ''' <summary>
     ''' Fields follow the constructor arguments one to one.
     ''' </summary>
-    Public lifePointegers As UInteger
-    Public maxLifePointegers As UInteger
-    Public baseMaxLifePointegers As UInteger
+    Public lifePoints As UInteger
+    Public maxLifePoints As UInteger
+    Public baseMaxLifePoints As UInteger
     Public permanentDamagePercent As UInteger
-    Public shieldPointegers As UInteger
-    Public actionPointegers As Integer
-    Public maxActionPointegers As Integer
-    Public movementPointegers As Integer
-    Public maxMovementPointegers As Integer
+    Public shieldPoints As UInteger
+    Public actionPoints As Integer
+    Public maxActionPoints As Integer
+    Public movementPoints As Integer
+    Public maxMovementPoints As Integer
     Public summoner As Double
     Public summoned As Boolean
     Public neutralElementResistPercent As Integer

@@ -5,7 +5,7 @@ Imports MoonSharp.Interpreter
 ''' positive.
 ''' </summary>
 <MoonSharpUserData>
-Public Class GameActionFightPointegersVariationMessage
+Public Class GameActionFightPointsVariationMessage
     Inherits AbstractGameActionMessage
 
     Public Sub New()

@@ -2,7 +2,7 @@ Imports MoonSharp.Interpreter
 Imports System
 
 <Global.MoonSharp.Interpreter.MoonSharpUserDataAttribute()>
-Public Class GameActionFightLifePointegersGainMessage
+Public Class GameActionFightDodgePointLossMessage
     Inherits AbstractGameActionMessage
 
     <DebuggerBrowsable(DebuggerBrowsableState.Never)>
@@ -12,7 +12,7 @@ Public Class GameActionFightLifePointegersGainMessage
 
     Public targetId As Double
     ''' <summary>
-    ''' Unsigned here, unlike the signed delta in GameActionFightModifyEffectsDurationMessage.
+    ''' Unsigned amount from 0 to 4,294,967,295, so a negative loss cannot be stored.
     ''' </summary>
-    Public delta As UInteger
+    Public amount As UInteger
 End Class

@@ -2,7 +2,7 @@ Imports MoonSharp.Interpreter
 Imports System
 
 <Global.MoonSharp.Interpreter.MoonSharpUserDataAttribute()>
-Public Class GameActionFightLifePointegersLostMessage
+Public Class GameActionFightLifePointsGainMessage
     Inherits AbstractGameActionMessage
 
     <DebuggerBrowsable(DebuggerBrowsableState.Never)>
@@ -11,11 +11,8 @@ Public Class GameActionFightLifePointegersLostMessage
     Private _isInitialized As Boolean
 
     Public targetId As Double
-    Public loss As UInteger
-    Public permanentDamages As UInteger
     ''' <summary>
-    ''' elementId is signed while loss and permanentDamages are unsigned, and the shield
-    ''' subclass inherits all four.
+    ''' Unsigned here, unlike the signed delta in GameActionFightModifyEffectsDurationMessage.
     ''' </summary>
-    Public elementId As Integer
+    Public delta As UInteger
 End Class

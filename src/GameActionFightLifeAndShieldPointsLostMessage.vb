@@ -2,8 +2,8 @@ Imports MoonSharp.Interpreter
 Imports System
 
 <Global.MoonSharp.Interpreter.MoonSharpUserDataAttribute()>
-Public Class GameActionFightLifeAndShieldPointegersLostMessage
-    Inherits GameActionFightLifePointegersLostMessage
+Public Class GameActionFightLifeAndShieldPointsLostMessage
+    Inherits GameActionFightLifePointsLostMessage
 
     <DebuggerBrowsable(DebuggerBrowsableState.Never)>
     Private _ProtocolID As Integer

@@ -2,7 +2,7 @@ Imports MoonSharp.Interpreter
 Imports System
 
 <Global.MoonSharp.Interpreter.MoonSharpUserDataAttribute()>
-Public Class GameActionFightDodgePointegerLossMessage
+Public Class GameActionFightLifePointsLostMessage
     Inherits AbstractGameActionMessage
 
     <DebuggerBrowsable(DebuggerBrowsableState.Never)>
@@ -11,8 +11,11 @@ Public Class GameActionFightDodgePointegerLossMessage
     Private _isInitialized As Boolean
 
     Public targetId As Double
+    Public loss As UInteger
+    Public permanentDamages As UInteger
     ''' <summary>
-    ''' Unsigned amount from 0 to 4,294,967,295, so a negative loss cannot be stored.
+    ''' elementId is signed while loss and permanentDamages are unsigned, and the shield
+    ''' subclass inherits all four.
     ''' </summary>
-    Public amount As UInteger
+    Public elementId As Integer
 End Class
