@@ -1,9 +1,8 @@
 Imports MoonSharp.Interpreter
 Imports System
-Imports System.Collections.Generic
 
 <Global.MoonSharp.Interpreter.MoonSharpUserDataAttribute()>
-Public Class ForgettableSpellListUpdateeMessage
+Public Class FriendUpdateMessage
     Inherits NetworkMessage
 
     <DebuggerBrowsable(DebuggerBrowsableState.Never)>
@@ -11,10 +10,9 @@ Public Class ForgettableSpellListUpdateeMessage
 
     Private _isInitialized As Boolean
 
-    Public action As UInteger
     ''' <summary>
-    ''' Each ForgettableSpellItem carries its own available flag alongside the inherited
-    ''' SpellItem fields.
+    ''' Object-typed like FriendAddedMessage.friendAdded, so scripts must check the runtime
+    ''' type.
     ''' </summary>
-    Public spells As List(Of ForgettableSpellItem)
+    Public friendUpdated As Object
 End Class

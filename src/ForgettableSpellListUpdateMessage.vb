@@ -1,8 +1,9 @@
 Imports MoonSharp.Interpreter
 Imports System
+Imports System.Collections.Generic
 
 <Global.MoonSharp.Interpreter.MoonSharpUserDataAttribute()>
-Public Class FriendUpdateeMessage
+Public Class ForgettableSpellListUpdateMessage
     Inherits NetworkMessage
 
     <DebuggerBrowsable(DebuggerBrowsableState.Never)>
@@ -10,9 +11,10 @@ Public Class FriendUpdateeMessage
 
     Private _isInitialized As Boolean
 
+    Public action As UInteger
     ''' <summary>
-    ''' Object-typed like FriendAddedMessage.friendAdded, so scripts must check the runtime
-    ''' type.
+    ''' Each ForgettableSpellItem carries its own available flag alongside the inherited
+    ''' SpellItem fields.
     ''' </summary>
-    Public friendUpdateed As Object
+    Public spells As List(Of ForgettableSpellItem)
 End Class

@@ -5,7 +5,7 @@ Imports MoonSharp.Interpreter
 ''' targetId and count.
 ''' </summary>
 <MoonSharpUserData>
-Public Class GameActionUpdateeEffectTriggerCountMessage
+Public Class GameActionUpdateEffectTriggerCountMessage
     Inherits NetworkMessage
 
     Public Sub New()
