@@ -14,5 +14,5 @@ Public Class FollowQuestObjectiveRequestMessage
     ''' <summary>
     ''' Signed, unlike questId; Lua scripts must use this exact spelling to reach it.
     ''' </summary>
-    Public objecttiveId As Integer
+    Public objectiveId As Integer
 End Class
